@@ -748,3 +748,27 @@ Public Class DS
         End Property
     End Class
 End Class
+
+Namespace DSTableAdapters
+    
+    '''<summary>
+    '''Represents the connection used to retrieve data.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class MainTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private _connection As Global.System.Data.SqlServerCe.SqlCeConnection
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend ReadOnly Property Connection() As Global.System.Data.SqlServerCe.SqlCeConnection
+            Get
+                If (Me._connection Is Nothing) Then
+                    Me._connection = New Global.System.Data.SqlServerCe.SqlCeConnection("Data Source=" & Global.System.IO.Path.Combine(Global.System.AppDomain.CurrentDomain.BaseDirectory, "ZalneVan.sdf"))
+                End If
+                Return Me._connection
+            End Get
+        End Property
+    End Class
+End Namespace
