@@ -160,4 +160,41 @@ Public Class MainFormTests
         F.CB_SearchBy.SelectedItem = "IATA"
         Assert.Equal(3, F.Txt_Search.MaxLength)
     End Sub
+
+    <Fact>
+    Public Sub AboutShowsRecordCountAndCloses()
+        Dim F As ZalneVan.Frm_Main = Start()
+        Dim Records As String = Nothing
+        Dim StillOpen As Boolean = True
+        Dim T As New Timer With {.Interval = 200}
+        AddHandler T.Tick, Sub()
+                               T.Stop()
+                               Records = ZalneVan.My.Forms.Frm_About.LB_Records.Text
+                               ZalneVan.My.Forms.Frm_About.MenuItem1.PerformClick()
+                               StillOpen = ZalneVan.My.Forms.Frm_About.Visible
+                           End Sub
+        T.Start()
+        F.MI_About.PerformClick()
+
+        Assert.Equal("21 Records", Records)
+        Assert.False(StillOpen)
+    End Sub
+
+    <Fact>
+    Public Sub PastePutsClipboardTextInTheBox()
+        Dim F As ZalneVan.Frm_Main = Start()
+        Clipboard.SetText("JFK")
+        Raise(F.PB_Paste, "OnClick", EventArgs.Empty)
+
+        Assert.Equal("JFK", F.Txt_Search.Text)
+    End Sub
+
+    <Fact>
+    Public Sub ExitClosesTheMainForm()
+        Dim F As ZalneVan.Frm_Main = Start()
+        F.MI_Exit.PerformClick()
+        Application.DoEvents()
+
+        Assert.True(F.IsDisposed)
+    End Sub
 End Class
