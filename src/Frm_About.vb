@@ -21,6 +21,7 @@ Public Class Frm_About
         ' count(*) returns one value, and CInt makes it an Integer, so an empty Main table shows
         ' 0.
         Dim Nr As Integer = CInt(Cmd.ExecuteScalar)
+        DataSet.Connection.Close()
         ' Replaces the designer's placeholder "0 Records." with the real count.
         LB_Records.Text = CStr(Nr) & " Records"
     End Sub

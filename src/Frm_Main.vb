@@ -51,6 +51,8 @@ Public Class Frm_Main
             If X > ResPerPage * (Page - 1) Then M &= GenerateResult(R)
             X += 1
         End While
+        R.Close()
+        DA.Connection.Close()
 
 
         ' The browser stays hidden until WB_DocumentCompleted shows it, so a half-loaded page is
@@ -167,6 +169,7 @@ Public Class Frm_Main
     End Sub
 
     Private Sub PB_Prev_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PB_Prev.Click
+        If Page <= 1 Then Exit Sub
         Cursor.Current = Cursors.WaitCursor
         Page -= 1
         Me.Lb_CurrentPage.Text = Page
@@ -186,6 +189,7 @@ Public Class Frm_Main
     End Sub
 
     Private Sub PB_Next_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PB_Next.Click
+        If Page >= Me.Lb_TotalPages.Text Then Exit Sub
         Cursor.Current = Cursors.WaitCursor
         Page += 1
         Me.Lb_CurrentPage.Text = Page
@@ -221,6 +225,7 @@ Public Class Frm_Main
         C.Parameters.AddWithValue("@Search", Me.Txt_Search.Text.Replace("*", "%"))
 
         Dim Cnt As Integer = C.ExecuteScalar
+        DA.Connection.Close()
 
         Me.Lb_TotalRes.Text = Cnt & " Airports."
 

@@ -35,6 +35,13 @@ Public Class MainFormTests
     End Function
 
     ''' <summary>
+    ''' Counts this process's open files that are the program's database.
+    ''' </summary>
+    Private Function OpenDatabaseFiles() As Integer
+        Return IO.Directory.GetFiles("/proc/self/fd").Count(Function(P) New Mono.Unix.UnixSymbolicLinkInfo(P).ContentsPath.EndsWith("ZalneVan.sdf"))
+    End Function
+
+    ''' <summary>
     ''' The placeholder images are plain fills: active and inactive ones differ in colour.
     ''' </summary>
     Private Sub AssertImage(ByVal Expected As Drawing.Bitmap, ByVal P As PictureBox)
@@ -55,6 +62,7 @@ Public Class MainFormTests
     <Fact>
     Public Sub SearchFromMenuShowsFirstPageOfFive()
         Dim F As ZalneVan.Frm_Main = Start()
+        Dim Open As Integer = OpenDatabaseFiles()
         Search(F, "Country", "United States")
 
         Assert.Equal("8 Airports.", F.Lb_TotalRes.Text)
@@ -70,6 +78,8 @@ Public Class MainFormTests
         Assert.Contains("<b>Web:</b> N/A", Page())
         AssertImage(ZalneVan.My.Resources.next_blue, F.PB_Next)
         AssertImage(ZalneVan.My.Resources.prev_inactive_blue, F.PB_Prev)
+        ' The count and the page queries close their connections.
+        Assert.Equal(Open, OpenDatabaseFiles())
     End Sub
 
     <Fact>
@@ -120,9 +130,11 @@ Public Class MainFormTests
         AssertImage(ZalneVan.My.Resources.prev_inactive_blue, F.PB_Prev)
         AssertImage(ZalneVan.My.Resources.next_blue, F.PB_Next)
 
-        ' Before the first page the key does nothing.
+        ' Before the first page the key and the inactive picture do nothing.
         Raise(F, "OnKeyDown", New KeyEventArgs(Keys.Left))
+        Raise(F.PB_Prev, "OnClick", EventArgs.Empty)
         Assert.Equal("1", F.Lb_CurrentPage.Text)
+        Assert.Contains("ATL", Page())
     End Sub
 
     <Fact>

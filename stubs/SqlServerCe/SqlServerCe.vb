@@ -5,6 +5,7 @@
 
 Public Class SqlCeConnection
     Friend ReadOnly Inner As Mono.Data.Sqlite.SqliteConnection
+    Friend ReadOnly Commands As New List(Of Mono.Data.Sqlite.SqliteCommand)
 
     Public Sub New(ByVal connectionString As String)
         Inner = New Mono.Data.Sqlite.SqliteConnection(connectionString)
@@ -12,6 +13,15 @@ Public Class SqlCeConnection
 
     Public Sub Open()
         Inner.Open()
+    End Sub
+
+    ' SQLite keeps the file open while a command on it holds a prepared statement. Setting a
+    ' command's connection again lets go of its statement, so closing closes the file.
+    Public Sub Close()
+        For Each Command As Mono.Data.Sqlite.SqliteCommand In Commands
+            Command.Connection = Inner
+        Next
+        Inner.Close()
     End Sub
 End Class
 
@@ -23,6 +33,7 @@ Public Class SqlCeCommand
         Dim Top As Text.RegularExpressions.Match = Text.RegularExpressions.Regex.Match(commandText, "\bTOP\s*\(\s*(\d+)\s*\)\s*", Text.RegularExpressions.RegexOptions.IgnoreCase)
         If Top.Success Then commandText = commandText.Remove(Top.Index, Top.Length) & " LIMIT " & Top.Groups(1).Value
         Inner = New Mono.Data.Sqlite.SqliteCommand(commandText, connection.Inner)
+        connection.Commands.Add(Inner)
         ParameterList = New SqlCeParameterCollection(Inner.Parameters)
     End Sub
 
@@ -63,6 +74,10 @@ Public Class SqlCeDataReader
     Public Function Read() As Boolean
         Return Inner.Read()
     End Function
+
+    Public Sub Close()
+        Inner.Close()
+    End Sub
 
     Default Public ReadOnly Property Item(ByVal index As Integer) As Object
         Get
