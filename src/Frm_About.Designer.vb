@@ -22,7 +22,7 @@ Partial Class Frm_About
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Frm_About))
         Me.mainMenu1 = New System.Windows.Forms.MainMenu
-        Me.MenuItem1 = New System.Windows.Forms.MenuItem
+        Me.MI_Close = New System.Windows.Forms.MenuItem
         Me.MI_WebSite = New System.Windows.Forms.MenuItem
         Me.Label1 = New System.Windows.Forms.Label
         Me.Label2 = New System.Windows.Forms.Label
@@ -41,12 +41,12 @@ Partial Class Frm_About
         '
         'mainMenu1
         '
-        Me.mainMenu1.MenuItems.Add(Me.MenuItem1)
+        Me.mainMenu1.MenuItems.Add(Me.MI_Close)
         Me.mainMenu1.MenuItems.Add(Me.MI_WebSite)
         '
-        'MenuItem1
+        'MI_Close
         '
-        Me.MenuItem1.Text = "Close"
+        Me.MI_Close.Text = "Close"
         '
         'MI_WebSite
         '
@@ -195,7 +195,7 @@ Partial Class Frm_About
     Friend WithEvents Label7 As System.Windows.Forms.Label
     Friend WithEvents LB_BRIRENEX As System.Windows.Forms.LinkLabel
     Friend WithEvents LB_Mail As System.Windows.Forms.LinkLabel
-    Friend WithEvents MenuItem1 As System.Windows.Forms.MenuItem
+    Friend WithEvents MI_Close As System.Windows.Forms.MenuItem
     Friend WithEvents MI_WebSite As System.Windows.Forms.MenuItem
     Friend WithEvents LB_Records As System.Windows.Forms.Label
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox

@@ -3,7 +3,7 @@ Imports System.Data.SqlServerCe
 
 Public Class Frm_About
 
-    Private Sub MenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem1.Click
+    Private Sub MI_Close_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MI_Close.Click
         Me.Close()
     End Sub
 
@@ -12,16 +12,16 @@ Public Class Frm_About
 
         '***** Main *********
         Dim Cmd As SqlCeCommand
-        Dim DataSet As ZalneVan.DSTableAdapters.MainTableAdapter
-        DataSet = New ZalneVan.DSTableAdapters.MainTableAdapter
+        Dim DA As ZalneVan.DSTableAdapters.MainTableAdapter
+        DA = New ZalneVan.DSTableAdapters.MainTableAdapter
         ' The command runs on this connection, so it must be open first.
-        DataSet.Connection.Open()
-        Cmd = New SqlCeCommand("SELECT count(*) FROM [Main]", DataSet.Connection)
+        DA.Connection.Open()
+        Cmd = New SqlCeCommand("SELECT count(*) FROM [Main]", DA.Connection)
 
         ' count(*) returns one value, and CInt makes it an Integer, so an empty Main table shows
         ' 0.
         Dim Nr As Integer = CInt(Cmd.ExecuteScalar)
-        DataSet.Connection.Close()
+        DA.Connection.Close()
         ' Replaces the designer's placeholder "0 Records." with the real count.
         LB_Records.Text = CStr(Nr) & " Records"
     End Sub

@@ -276,7 +276,7 @@ Public Class Frm_Main
         ' $$$ in resource HTML becomes the application folder, so relative resource paths resolve.
         Str = Str.Replace("$$$", AppPath)
 
-        Frm_Options.TextBox1.Text = Str
+        Frm_Options.Txt_HTML.Text = Str
 
         Return Str
     End Function

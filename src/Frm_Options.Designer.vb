@@ -21,16 +21,16 @@ Partial Class Frm_Options
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.mainMenu1 = New System.Windows.Forms.MainMenu
-        Me.TextBox1 = New System.Windows.Forms.TextBox
+        Me.Txt_HTML = New System.Windows.Forms.TextBox
         Me.SuspendLayout()
         '
-        'TextBox1
+        'Txt_HTML
         '
-        Me.TextBox1.Location = New System.Drawing.Point(3, 9)
-        Me.TextBox1.Multiline = True
-        Me.TextBox1.Name = "TextBox1"
-        Me.TextBox1.Size = New System.Drawing.Size(234, 259)
-        Me.TextBox1.TabIndex = 0
+        Me.Txt_HTML.Location = New System.Drawing.Point(3, 9)
+        Me.Txt_HTML.Multiline = True
+        Me.Txt_HTML.Name = "Txt_HTML"
+        Me.Txt_HTML.Size = New System.Drawing.Size(234, 259)
+        Me.Txt_HTML.TabIndex = 0
         '
         'Frm_Options
         '
@@ -38,12 +38,12 @@ Partial Class Frm_Options
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Dpi
         Me.AutoScroll = True
         Me.ClientSize = New System.Drawing.Size(240, 268)
-        Me.Controls.Add(Me.TextBox1)
+        Me.Controls.Add(Me.Txt_HTML)
         Me.Menu = Me.mainMenu1
         Me.Name = "Frm_Options"
         Me.Text = "Frm_Options"
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_HTML As System.Windows.Forms.TextBox
 End Class

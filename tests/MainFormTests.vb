@@ -27,7 +27,7 @@ Public Class MainFormTests
     End Sub
 
     Private Function Page() As String
-        Return ZalneVan.My.Forms.Frm_Options.TextBox1.Text
+        Return ZalneVan.My.Forms.Frm_Options.Txt_HTML.Text
     End Function
 
     Private Function Count(ByVal Text As String, ByVal Part As String) As Integer
@@ -182,7 +182,7 @@ Public Class MainFormTests
         AddHandler T.Tick, Sub()
                                T.Stop()
                                Records = ZalneVan.My.Forms.Frm_About.LB_Records.Text
-                               ZalneVan.My.Forms.Frm_About.MenuItem1.PerformClick()
+                               ZalneVan.My.Forms.Frm_About.MI_Close.PerformClick()
                                StillOpen = ZalneVan.My.Forms.Frm_About.Visible
                            End Sub
         T.Start()
