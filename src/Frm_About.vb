@@ -23,7 +23,7 @@ Public Class Frm_About
         Dim Nr As Integer = CInt(Cmd.ExecuteScalar)
         DA.Connection.Close()
         ' Replaces the designer's placeholder "0 Records." with the real count.
-        LB_Records.Text = CStr(Nr) & " Records"
+        LB_Records.Text = Nr & " Records"
     End Sub
 
     Private Sub LB_BRIRENEX_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LB_BRIRENEX.Click

@@ -40,10 +40,8 @@ Public Class Frm_Main
         DA.Connection.Open()
 
         Dim R As SqlServerCe.SqlCeDataReader = C.ExecuteReader
-        Dim M As String = ""
+        Dim M As String = "<body style=""margin: 0px"">"
         Dim X As Integer = 1
-
-        M = "<body style=""margin: 0px"">"
 
         While R.Read
             ' X counts rows from 1, so only rows past the previous pages are kept. For page 3 that
