@@ -221,6 +221,7 @@ Partial Class Frm_Main
         'CB_SearchBy
         '
         Me.CB_SearchBy.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.CB_SearchBy.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.CB_SearchBy.Items.Add("IATA")
         Me.CB_SearchBy.Items.Add("ICAO")
         Me.CB_SearchBy.Items.Add("Country")

@@ -80,6 +80,12 @@ Public Class MainFormTests
         AssertImage(ZalneVan.My.Resources.prev_inactive_blue, F.PB_Prev)
         ' The count and the page queries close their connections.
         Assert.Equal(Open, OpenDatabaseFiles())
+
+        ' The search-by box only chooses a field: text put into it leaves the field as it was.
+        F.CB_SearchBy.Text = "a"
+        Assert.Equal("Country", F.CB_SearchBy.Text)
+        F.MI_Search.PerformClick()
+        Assert.Equal("8 Airports.", F.Lb_TotalRes.Text)
     End Sub
 
     <Fact>
